@@ -5,7 +5,7 @@ Module Form2Tests
     Private loadFailure As Exception
 
     Function Main() As Integer
-        ' Windows Forms hands an exception thrown in Form2_Load to this event, not to the caller of Show.
+        ' Mono's Windows Forms hands an exception thrown in Form2_Load to this event, not to the caller of Show.
         AddHandler Application.ThreadException, Sub(sender, e) loadFailure = e.Exception
         Run("Form2 shows the customers report with demoParametro", AddressOf ShowsReportWithParameter)
         Run("Form2 fails naming a missing report or an undeclared parameter", AddressOf FailsNamingWhatIsMissing)
