@@ -19,7 +19,7 @@ Public Class Form2
         ReportViewer1.ProcessingMode = Microsoft.Reporting.WinForms.ProcessingMode.Local
 
         'Envio de parametros
-        Me.reportViewer1.LocalReport.SetParameters(parametroInforme)
+        Me.ReportViewer1.LocalReport.SetParameters(parametroInforme)
 
         ' Render only after the path and parameters are set, so the report shows them.
         Me.ReportViewer1.RefreshReport()
